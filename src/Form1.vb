@@ -85,6 +85,7 @@ Public Class Form1
             cmnd.Connection = con
             cmnd.ExecuteNonQuery()
             con.Close()
+            resetRegFields()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -106,6 +107,12 @@ Public Class Form1
         ' TextChanged fires on every change, so the lookup runs only once at least 10 characters
         ' are present.
         If rfidTextBox.Text <> String.Empty And rfidTextBox.Text.Length >= 10 Then
+            ' The previous person's details go before the lookup, so a card with no row shows none.
+            NameTxtBox2.Text = ""
+            EmailTextBox3.Text = ""
+            cntactTextBox4.Text = ""
+            DesignationTextBox2.Text = ""
+            ImagePictureBox2.ImageLocation = ""
             Try
 
 
@@ -119,8 +126,7 @@ Public Class Form1
                 Dim ds As DataSet = New DataSet
                 da.Fill(ds, "Pinfo")
                 Dim dt As DataTable = ds.Tables("Pinfo")
-                ' An unregistered card returns no rows, so this throws. The silent catch then
-                ' leaves the previous person on screen.
+                ' An unregistered card returns no rows, so this throws, and its details stay empty.
                 Dim dr As DataRow = dt.Rows(0)
                 ' Fields are read by position and assume the table order RFID, Name, Email,
                 ' ContactNum, Designation, photo.
