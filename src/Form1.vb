@@ -5,6 +5,10 @@ Imports System.Data.OleDb
 Public Class Form1
     Private comMangr As New CommManager
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's PictureBox keeps a picture it loaded in the background when ImageLocation is
+        ' cleared; one loaded at once goes, so Reset and a person without a photo show none.
+        imageBox.WaitOnLoad = True
+        ImagePictureBox2.WaitOnLoad = True
         'Fill the combobox with the com ports, and set the index 
         Try
             comMangr.SetPortNameValues(commPortCmbBx)
