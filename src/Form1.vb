@@ -147,7 +147,7 @@ Public Class Form1
                 timeStr = Now().TimeOfDay.ToString()
                 con.Close()
             Catch ex As Exception
-
+                con.Close()
             End Try
         End If
     End Sub

@@ -108,6 +108,10 @@ Public Class Form1Tests
         form.rfidTextBox.Text = "0F00FFFFFFFF"
         Assert.Equal({"", "", "", "", ""},
                      {form.NameTxtBox2.Text, form.EmailTextBox3.Text, form.cntactTextBox4.Text, form.DesignationTextBox2.Text, form.ImagePictureBox2.ImageLocation})
+        ' and leaves the database closed.
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim con As Object = GetType(rfid_Utility.Form1).GetField("con", flags).GetValue(form)
+        Assert.Equal(Data.ConnectionState.Closed, DirectCast(con.GetType().GetField("sqlite", flags).GetValue(con), Mono.Data.Sqlite.SqliteConnection).State)
         ' Fewer than 10 characters look nothing up.
         form.rfidTextBox.Text = "0F00A1B2C"
         Assert.Equal("", form.NameTxtBox2.Text)
