@@ -139,12 +139,6 @@ Public Class Form1
                 cntactTextBox4.Text = dr(3)
                 DesignationTextBox2.Text = dr(4)
                 ImagePictureBox2.ImageLocation = dr(5)
-                Dim res As String
-                Dim d As Date = Now()
-                ' There is no zero padding, so the 7th of March gives 3-7 followed by the year.
-                res = d.Month & "-" & d.Day & "-" & d.Year
-                Dim timeStr As String
-                timeStr = Now().TimeOfDay.ToString()
                 con.Close()
             Catch ex As Exception
                 con.Close()
