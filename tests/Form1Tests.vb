@@ -136,11 +136,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub LinksAskTheBrowserForTheirPages()
         form.Show()
-        For Each label In {form.Label15, form.Label35, form.Label37}
+        For Each label In {form.Label15, form.Label16, form.Label35, form.Label37}
             Click(label)
         Next
-        Assert.True(WaitFor(Function() File.Exists("IEXPLORE.log") AndAlso File.ReadAllLines("IEXPLORE.log").Length = 3))
-        Assert.Equal({"http://vendor.example/rfid-reader-serial.html", "http://vendor.example/rfid-reader-usb.html", "www.vendor.example"},
+        Assert.True(WaitFor(Function() File.Exists("IEXPLORE.log") AndAlso File.ReadAllLines("IEXPLORE.log").Length = 4))
+        Assert.Equal({"http://vendor.example/rfid-reader-serial.html", "http://vendor.example/rfid-reader-serial.html", "http://vendor.example/rfid-reader-usb.html", "www.vendor.example"},
                      File.ReadAllLines("IEXPLORE.log").OrderBy(Function(line) line))
     End Sub
 End Class
